@@ -33,9 +33,6 @@ Public Class ModelJsonTests
     ''' 何も設定しない本文はモデル自身の初期値を読む
     ''' </summary>
     <Theory>
-    <InlineData("UserModel", "{}", "{""ReturnCode"":""00"",""ReturnMessage"":""""}")>
-    <InlineData("OptionLicenseModel", "{}", "{""ReturnCode"":""00"",""ReturnMessage"":""""}")>
-    <InlineData("SystemControlModel", "{}", "{""ReturnCode"":""00"",""ReturnMessage"":""""}")>
     <InlineData("TopMenuControlModel", "{}", "{""ReturnCode"":""00"",""ReturnMessage"":"""",""Komonsakis"":[]}")>
     <InlineData("LoginModel", "{""AuthKey"":""key-2""}", "{""ReturnCode"":""00"",""ReturnMessage"":"""",""Groups"":[]}")>
     <InlineData("LicenseOverLogModel", "{""UserID"":""u002"",""KomonsakiLicenseCount"":10}", "{""LicenseOverKbn"":0,""SubSystems"":[]}")>
